@@ -894,7 +894,7 @@ Partial Class all_forms
         Me.TabPage2.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPage2.Size = New System.Drawing.Size(1102, 643)
         Me.TabPage2.TabIndex = 1
-        Me.TabPage2.Text = "Tllage and sowing"
+        Me.TabPage2.Text = "Tillage and sowing"
         '
         'Button21
         '

@@ -24,7 +24,7 @@ Public Class AllFormsTests
     Public Sub MainWindowShowsItsTabsPicturesAndGrids()
         Using form As New all_forms()
             Dim pages = form.TabControl1.TabPages.Cast(Of TabPage)()
-            Assert.Equal({"Crops", "Tllage and sowing", "Other operations", "Materials", "Results"}, pages.Select(Function(page) page.Text))
+            Assert.Equal({"Crops", "Tillage and sowing", "Other operations", "Materials", "Results"}, pages.Select(Function(page) page.Text))
             Assert.Same(form.TabPage1, form.TabControl1.SelectedTab)
             For Each page In pages
                 Dim pictures = page.Controls.OfType(Of PictureBox)()
